@@ -1,0 +1,4 @@
+Partial Class RPrint4NorvaTra
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+End Class
