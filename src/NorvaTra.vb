@@ -377,8 +377,9 @@ Public Class NorvaTra
                         PoPrint.celliGST1.Text = Point
                     End If
                 Else
-                    ' Cells are added in the order description, base value, SGST or UTGST, CGST,
-                    ' IGST, cess, total tax. This order sets the columns of every added row.
+                    ' Cells are added in the order description, base value, CGST, SGST or UTGST,
+                    ' IGST, cess, total tax, as in the heading row. This order sets the columns of
+                    ' every added row.
                     Dim row As New XRTableRow()
                     row.Font = font
                     row.Height = 25
@@ -413,7 +414,7 @@ Public Class NorvaTra
                     cell.Width = 83
                     cell.Font = font
                     cell.BorderColor = Color.Black
-                    cell.Text = Format(Val(dr.Item(TaxLabel)), Point)
+                    cell.Text = Format(Val(dr.Item("CGST")), Point)
 
                     cell.Borders = BorderSide.Right + BorderSide.Bottom
                     cell.TextAlignment = TextAlignment.MiddleRight
@@ -423,7 +424,7 @@ Public Class NorvaTra
                     cell.Width = 83
                     cell.Font = font
                     cell.BorderColor = Color.Black
-                    cell.Text = Format(Val(dr.Item("CGST")), Point)
+                    cell.Text = Format(Val(dr.Item(TaxLabel)), Point)
 
                     cell.Borders = BorderSide.Right + BorderSide.Bottom
                     cell.TextAlignment = TextAlignment.MiddleRight

@@ -17,12 +17,6 @@ Partial Public Class ShowPO4Belvatra
             Dim isPending As Object = Request.QueryString("IsPending")
             Dim scode As Object = Request.QueryString("SCode")
 
-            pdate = "2017-09-25"
-            pno = 21
-            pseries = "TP"
-            scode = 495
-            isPending = False
-
             POPM = New NorvaTra()
             ' CType parses the date text using the current culture, so an unparseable value throws
             ' here.
@@ -33,9 +27,9 @@ Partial Public Class ShowPO4Belvatra
 
             If (isPending IsNot Nothing) Then
                 If CType(isPending, Boolean) Then
-                    POPM.IsPending = False
-                Else
                     POPM.IsPending = True
+                Else
+                    POPM.IsPending = False
                 End If
             Else
                 ' An absent flag means IsPending is False.
