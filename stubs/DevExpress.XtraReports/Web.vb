@@ -69,40 +69,30 @@ Namespace DevExpress.XtraReports.Web
             Return control.Text
         End Function
 
+        ''' <summary>A table, row or cell as its HTML element, the picture box as an img, any other control as a div.</summary>
         Private Shared Sub RenderReportControl(ByVal control As XRControl, ByVal row As DataRow, ByVal writer As HtmlTextWriter)
             If Not control.Visible Then Return
             If control.Name <> "" Then writer.AddAttribute(HtmlTextWriterAttribute.Class, control.Name)
+            Dim tag As HtmlTextWriterTag = HtmlTextWriterTag.Div
+            Dim children As IEnumerable(Of XRControl) = control.Controls
             If TypeOf control Is XRTable Then
-                writer.RenderBeginTag(HtmlTextWriterTag.Table)
-                For Each tableRow As XRTableRow In CType(control, XRTable).Rows.Where(Function(r) r.Visible)
-                    If tableRow.Name <> "" Then writer.AddAttribute(HtmlTextWriterAttribute.Class, tableRow.Name)
-                    writer.RenderBeginTag(HtmlTextWriterTag.Tr)
-                    For Each cell As XRTableCell In tableRow.Cells
-                        If Not cell.Visible Then Continue For
-                        If cell.Name <> "" Then writer.AddAttribute(HtmlTextWriterAttribute.Class, cell.Name)
-                        writer.RenderBeginTag(HtmlTextWriterTag.Td)
-                        RenderContent(cell, row, writer)
-                        writer.RenderEndTag()
-                    Next
-                    writer.RenderEndTag()
-                Next
-                writer.RenderEndTag()
+                tag = HtmlTextWriterTag.Table
+                children = CType(control, XRTable).Rows
+            ElseIf TypeOf control Is XRTableRow Then
+                tag = HtmlTextWriterTag.Tr
+                children = CType(control, XRTableRow).Cells
+            ElseIf TypeOf control Is XRTableCell Then
+                tag = HtmlTextWriterTag.Td
             ElseIf TypeOf control Is XRPictureBox Then
+                tag = HtmlTextWriterTag.Img
                 writer.AddAttribute(HtmlTextWriterAttribute.Src, CType(control, XRPictureBox).ImageUrl)
-                writer.RenderBeginTag(HtmlTextWriterTag.Img)
-                writer.RenderEndTag()
-            Else
-                writer.RenderBeginTag(HtmlTextWriterTag.Div)
-                RenderContent(control, row, writer)
-                writer.RenderEndTag()
             End If
-        End Sub
-
-        Private Shared Sub RenderContent(ByVal control As XRControl, ByVal row As DataRow, ByVal writer As HtmlTextWriter)
+            writer.RenderBeginTag(tag)
             writer.WriteEncodedText(TextOf(control, row))
-            For Each child As XRControl In control.Controls
+            For Each child As XRControl In children
                 RenderReportControl(child, row, writer)
             Next
+            writer.RenderEndTag()
         End Sub
     End Class
 
