@@ -69,12 +69,13 @@ Namespace DevExpress.XtraReports.Web
             Return control.Text
         End Function
 
-        ''' <summary>A table, row or cell as its HTML element, the picture box as an img, any other control as a div.</summary>
+        ''' <summary>A table, row or cell as its HTML element, the picture box as an img, any other control as a div;
+        ''' a control's Controls by Location, top to bottom then left to right, and its text only where it holds none.</summary>
         Private Shared Sub RenderReportControl(ByVal control As XRControl, ByVal row As DataRow, ByVal writer As HtmlTextWriter)
             If Not control.Visible Then Return
             If control.Name <> "" Then writer.AddAttribute(HtmlTextWriterAttribute.Class, control.Name)
             Dim tag As HtmlTextWriterTag = HtmlTextWriterTag.Div
-            Dim children As IEnumerable(Of XRControl) = control.Controls
+            Dim children As IEnumerable(Of XRControl) = control.Controls.OrderBy(Function(c) c.Location.Y).ThenBy(Function(c) c.Location.X)
             If TypeOf control Is XRTable Then
                 tag = HtmlTextWriterTag.Table
                 children = CType(control, XRTable).Rows
@@ -88,7 +89,7 @@ Namespace DevExpress.XtraReports.Web
                 writer.AddAttribute(HtmlTextWriterAttribute.Src, CType(control, XRPictureBox).ImageUrl)
             End If
             writer.RenderBeginTag(tag)
-            writer.WriteEncodedText(TextOf(control, row))
+            If Not children.Any() Then writer.WriteEncodedText(TextOf(control, row))
             For Each child As XRControl In children
                 RenderReportControl(child, row, writer)
             Next
