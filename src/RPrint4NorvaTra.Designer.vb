@@ -1,6 +1,6 @@
 Imports Fennoren.Shopaid4Sql
 
-Partial Class RPrint4NorvaTra
+Partial Public Class RPrint4NorvaTra
     Inherits DevExpress.XtraReports.UI.XtraReport
 
     Public Sub New()

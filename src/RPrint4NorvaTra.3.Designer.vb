@@ -1,4 +1,0 @@
-Partial Public Class RPrint4NorvaTra
-    Inherits DevExpress.XtraReports.UI.XtraReport
-
-End Class

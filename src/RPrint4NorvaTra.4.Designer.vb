@@ -1,4 +1,0 @@
-Partial Class RPrint4NorvaTra
-    Inherits DevExpress.XtraReports.UI.XtraReport
-
-End Class
