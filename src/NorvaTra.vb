@@ -43,7 +43,6 @@ Public Class NorvaTra
         Dim XmlReader As StringReader
         Dim taxtypes As Integer = 0
         Dim TaxLabel As String = ""
-        Dim IgstLabel As String = ""
         Dim ReportFormat As String
         Dim Pformat As String
         Dim Point As String
@@ -56,8 +55,6 @@ Public Class NorvaTra
         Dim Td As DataSet
         Dim DatasetDP As DataSet
 
-        Dim fontFamily As String
-        Dim fontSize As Integer
         Dim font As Font
         Dim dt As DataTable
         Dim dr As DataRow
@@ -123,9 +120,9 @@ Public Class NorvaTra
 
             If File.Exists(HttpContext.Current.Request.MapPath("/shopaid/popages/poprint/StoreAddress.txt")) Then
                 ' The reader detects the file's encoding from a byte order mark if one is present.
-                Dim Strore As StreamReader = New StreamReader(HttpContext.Current.Request.MapPath("/shopaid/popages/poprint/StoreAddress.txt"), True)
-                Dim StoreAddress As String = Strore.ReadToEnd
-                Strore.Close()
+                Dim StoreAddressReader As StreamReader = New StreamReader(HttpContext.Current.Request.MapPath("/shopaid/popages/poprint/StoreAddress.txt"), True)
+                Dim StoreAddress As String = StoreAddressReader.ReadToEnd
+                StoreAddressReader.Close()
                 Dim XmlAddrD As XmlDocument = New XmlDocument
                 XmlAddrD.LoadXml(StoreAddress)
                 SupplierNodes = XmlAddrD.DocumentElement.SelectSingleNode("//StoreAddress/Address")
@@ -308,10 +305,7 @@ Public Class NorvaTra
             Td = New DataSet
             Helper.GetTaxBreakUpResult(Con, Pctd, "SSP_GetTaxBreakUp4Transaction", True, Nothing, Td, Nothing, Nothing)
 
-            fontFamily = "Tahoma"
-            fontSize = 9
-            font = New Drawing.Font(fontFamily, fontSize, FontStyle.Regular)
-            IgstLabel = ""
+            font = New Font("Tahoma", 9, FontStyle.Regular)
             TaxLabel = ""
             ' TaxType 0, 1 and 2 all label the state column SGST, and 3 labels it UTGST. Any other
             ' type leaves TaxLabel empty, and the dr.Item(TaxLabel) lookups below then fail, so
@@ -331,7 +325,7 @@ Public Class NorvaTra
             ' a new table row. With no rows, the tax table keeps its designed text.
             For RowIndex = 0 To dt.Rows.Count - 1
                 dr = dt.Rows(RowIndex)
-                If RowIndex + 1 = 1 Then
+                If RowIndex = 0 Then
                     If dr("Description") <> "" Then
                         PoPrint.cellDesc.Text = dr.Item("Description")
                     Else
