@@ -12,16 +12,16 @@ Partial Public Class ShowPO4Belvatra
         Try
             Dim POPM As IPOPrint
             Dim pdate As String = Request.QueryString("PODate")
-            Dim pno As Object = Request.QueryString("PONo")
-            Dim pseries As Object = Request.QueryString("POSeries")
-            Dim isPending As Object = Request.QueryString("IsPending")
-            Dim scode As Object = Request.QueryString("SCode")
+            Dim pno As String = Request.QueryString("PONo")
+            Dim pseries As String = Request.QueryString("POSeries")
+            Dim isPending As String = Request.QueryString("IsPending")
+            Dim scode As String = Request.QueryString("SCode")
 
             POPM = New NorvaTra()
             ' CType parses the date text using the current culture, so an unparseable value throws
             ' here.
             POPM.TransactionDate = CType(pdate, Date)
-            POPM.TransactionSeries = CType(pseries, String)
+            POPM.TransactionSeries = pseries
             POPM.TransactionNumber = CType(pno, Integer)
             POPM.StoreCode = CType(scode, Integer)
 
@@ -37,10 +37,8 @@ Partial Public Class ShowPO4Belvatra
             End If
 
 
-            Dim obj As Object = POPM.CreatePrint
-
             ' If CreatePrint returns a non-report object, this cast throws.
-            ReportViewer1.Report = CType(obj, DevExpress.XtraReports.UI.XtraReport)
+            ReportViewer1.Report = CType(POPM.CreatePrint, DevExpress.XtraReports.UI.XtraReport)
 
         Catch ex As Exception
             Response.Write(Helper.FormatErrorMessage(ex, ErrorMsgFormat.HTML))
