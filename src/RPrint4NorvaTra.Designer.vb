@@ -136,7 +136,7 @@ Partial Public Class RPrint4NorvaTra
     Friend WithEvents XrTableRow16 As DevExpress.XtraReports.UI.XRTableRow
     Friend WithEvents XrTableCell11 As DevExpress.XtraReports.UI.XRTableCell
     Friend WithEvents cellPODate As DevExpress.XtraReports.UI.XRTableCell
-    Friend WithEvents sdf As DevExpress.XtraReports.UI.XRTableRow
+    Friend WithEvents rowStoreAddress2 As DevExpress.XtraReports.UI.XRTableRow
     Friend WithEvents cellStoreAddress2 As DevExpress.XtraReports.UI.XRTableCell
     Friend WithEvents XrTableRow6 As DevExpress.XtraReports.UI.XRTableRow
     Friend WithEvents cellStoreAddress3 As DevExpress.XtraReports.UI.XRTableCell

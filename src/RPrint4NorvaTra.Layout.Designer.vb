@@ -132,7 +132,7 @@ Partial Class RPrint4NorvaTra
         Me.cellStoreName = New DevExpress.XtraReports.UI.XRTableCell
         Me.XrTableRow5 = New DevExpress.XtraReports.UI.XRTableRow
         Me.cellStoreAddress1 = New DevExpress.XtraReports.UI.XRTableCell
-        Me.sdf = New DevExpress.XtraReports.UI.XRTableRow
+        Me.rowStoreAddress2 = New DevExpress.XtraReports.UI.XRTableRow
         Me.cellStoreAddress2 = New DevExpress.XtraReports.UI.XRTableCell
         Me.XrTableRow6 = New DevExpress.XtraReports.UI.XRTableRow
         Me.cellStoreAddress3 = New DevExpress.XtraReports.UI.XRTableCell
@@ -1409,7 +1409,7 @@ Partial Class RPrint4NorvaTra
         Me.XrTable1.Borders = DevExpress.XtraPrinting.BorderSide.None
         Me.XrTable1.Location = New System.Drawing.Point(8, 133)
         Me.XrTable1.Name = "XrTable1"
-        Me.XrTable1.Rows.AddRange(New DevExpress.XtraReports.UI.XRTableRow() {Me.XrTableRow2, Me.XrTableRow5, Me.sdf, Me.XrTableRow6})
+        Me.XrTable1.Rows.AddRange(New DevExpress.XtraReports.UI.XRTableRow() {Me.XrTableRow2, Me.XrTableRow5, Me.rowStoreAddress2, Me.XrTableRow6})
         Me.XrTable1.Size = New System.Drawing.Size(489, 134)
         Me.XrTable1.StylePriority.UseBorders = False
         '
@@ -1451,15 +1451,15 @@ Partial Class RPrint4NorvaTra
         Me.cellStoreAddress1.StylePriority.UseTextAlignment = False
         Me.cellStoreAddress1.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleLeft
         '
-        'sdf
+        'rowStoreAddress2
         '
-        Me.sdf.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.cellStoreAddress2})
-        Me.sdf.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.sdf.Name = "sdf"
-        Me.sdf.Size = New System.Drawing.Size(489, 34)
-        Me.sdf.StylePriority.UseFont = False
-        Me.sdf.StylePriority.UseTextAlignment = False
-        Me.sdf.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleLeft
+        Me.rowStoreAddress2.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.cellStoreAddress2})
+        Me.rowStoreAddress2.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.rowStoreAddress2.Name = "rowStoreAddress2"
+        Me.rowStoreAddress2.Size = New System.Drawing.Size(489, 34)
+        Me.rowStoreAddress2.StylePriority.UseFont = False
+        Me.rowStoreAddress2.StylePriority.UseTextAlignment = False
+        Me.rowStoreAddress2.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleLeft
         '
         'cellStoreAddress2
         '
