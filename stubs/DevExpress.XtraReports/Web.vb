@@ -30,13 +30,13 @@ Namespace DevExpress.XtraReports.Web
             RenderBands(Of ReportHeaderBand)(Report.Bands, Nothing, writer)
             RenderBands(Of PageHeaderBand)(Report.Bands, Nothing, writer)
             RenderBands(Of DetailBand)(Report.Bands, Nothing, writer)
-            For Each sub_ As DetailReportBand In Report.Bands.OfType(Of DetailReportBand)().OrderBy(Function(b) b.Level)
-                If Not sub_.Visible Then Continue For
-                RenderBands(Of GroupHeaderBand)(sub_.Bands, Nothing, writer)
-                For Each row As DataRow In RowsOf(sub_)
-                    RenderBands(Of DetailBand)(sub_.Bands, row, writer)
+            For Each detailReport As DetailReportBand In Report.Bands.OfType(Of DetailReportBand)().OrderBy(Function(b) b.Level)
+                If Not detailReport.Visible Then Continue For
+                RenderBands(Of GroupHeaderBand)(detailReport.Bands, Nothing, writer)
+                For Each row As DataRow In RowsOf(detailReport)
+                    RenderBands(Of DetailBand)(detailReport.Bands, row, writer)
                 Next
-                RenderBands(Of GroupFooterBand)(sub_.Bands, Nothing, writer)
+                RenderBands(Of GroupFooterBand)(detailReport.Bands, Nothing, writer)
             Next
             RenderBands(Of ReportFooterBand)(Report.Bands, Nothing, writer)
             RenderBands(Of PageFooterBand)(Report.Bands, Nothing, writer)
